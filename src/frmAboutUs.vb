@@ -1,0 +1,3 @@
+Public Class frmAboutUs
+
+End Class
