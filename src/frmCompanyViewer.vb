@@ -15,7 +15,7 @@ Public Class frmCompanyViewer
             Dim dirs As String() = Directory.GetDirectories("C:\Program Files\Common Files\wal")
             Dim d As String
             For Each d In dirs
-                ListBox1.Items.Add(d.Substring(d.LastIndexOf("\") + 1))
+                ListBox1.Items.Add(Path.GetFileName(d))
             Next
             ' With no pack registered, the register form takes over. With exactly one, the list is
             ' skipped and that pack opens at once.

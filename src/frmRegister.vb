@@ -76,7 +76,7 @@ Public Class frmRegister
                 chk = Mid(chk, 2)
             Next
             ok = ok & cchk
-            folder = "C:\Program Files\Common Files\wal\" & txtcompname.Text & ""
+            folder = Path.Combine("C:\Program Files\Common Files\wal", txtcompname.Text)
             ' The checksum must fill the code from character 13 up to the last four characters. A
             ' code shorter than 16 characters makes Mid throw.
             If Mid(Trim(txtregcode1.Text), 13, Len(txtregcode1.Text) - 16) = ok Then
