@@ -32,13 +32,14 @@ Partial Class frmAboutUs
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(330, 13)
         Me.Label1.TabIndex = 0
+        Me.Label1.UseMnemonic = False
         Me.Label1.Text = "LorraNix : Cloud-based Business Management & Accounting Software"
         '
         'frmAboutUs
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(370, 70)
+        Me.ClientSize = New System.Drawing.Size(420, 70)
         Me.Controls.Add(Me.Label1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
