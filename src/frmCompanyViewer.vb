@@ -27,10 +27,12 @@ Public Class frmCompanyViewer
             End If
             Me.Select()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub cmdlogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlogin.Click
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         compname = ListBox1.SelectedItem
         ' The pack name becomes the host name, so pack "Acme" gives "Acme.lorranix.example".
         webaddr = compname & ".lorranix.example"
@@ -44,6 +46,7 @@ Public Class frmCompanyViewer
     End Sub
 
     Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         compname = ListBox1.SelectedItem
         webaddr = compname & ".lorranix.example"
         frmWebAL.WebBrowser1.Navigate(webaddr)

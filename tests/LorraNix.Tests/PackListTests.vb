@@ -4,6 +4,14 @@ Imports LorraNix.My
 Public Class PackListTests
     <Fact>
     Public Sub LoginAndDoubleClickOpenTheSelectedPack()
+        Dim doubleClick = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        StartIn("Acme", "Beta")
+        MyProject.Forms.frmWebAL.Show()
+        MyProject.Forms.frmCompanyViewer.cmdlogin.PerformClick()
+        doubleClick.Invoke(MyProject.Forms.frmCompanyViewer.ListBox1, {EventArgs.Empty})
+        Assert.Null(LorraNix.webaddr)
+        Assert.True(MyProject.Forms.frmCompanyViewer.Visible)
+
         For Each pack As String In {"Beta", "Acme"}
             StartIn("Acme", "Beta")
             MyProject.Forms.frmWebAL.Show()
@@ -12,7 +20,7 @@ Public Class PackListTests
             If pack = "Beta" Then
                 viewer.cmdlogin.PerformClick()
             Else
-                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(viewer.ListBox1, {EventArgs.Empty})
+                doubleClick.Invoke(viewer.ListBox1, {EventArgs.Empty})
             End If
             Assert.Equal(pack, LorraNix.compname)
             Assert.Equal(pack & ".lorranix.example", LorraNix.webaddr)

@@ -25,8 +25,8 @@ Module Packs
         LorraNix.webaddr = Nothing
     End Sub
 
-    ''' <summary>Clicks the button and returns the text of the message box that the click shows.</summary>
-    Public Function MessageOf(ByVal button As Button) As String
+    ''' <summary>Runs the step and returns the text of the message box that it shows.</summary>
+    Public Function MessageOf(ByVal stepToRun As Action) As String
         Dim text As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
@@ -40,7 +40,7 @@ Module Packs
                                    Next
                                End Sub
         timer.Start()
-        button.PerformClick()
+        stepToRun()
         timer.Dispose()
         Return text
     End Function

@@ -7,7 +7,7 @@ Public Class RegisterTests
         register.Show()
         register.txtcompname.Text = packName
         register.txtregcode1.Text = code
-        Return MessageOf(register.cmdregister)
+        Return MessageOf(AddressOf register.cmdregister.PerformClick)
     End Function
 
     <Fact>

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports LorraNix.My
 
 Public Class StartUpTests
@@ -6,6 +7,10 @@ Public Class StartUpTests
         StartIn()
         MyProject.Forms.frmWebAL.Show()
         Assert.True(MyProject.Forms.frmRegister.Visible)
+
+        StartIn()
+        File.WriteAllText(WalFolder, "")
+        Assert.Contains(WalFolder, MessageOf(AddressOf MyProject.Forms.frmWebAL.Show))
 
         StartIn("Acme")
         MyProject.Forms.frmWebAL.Show()
