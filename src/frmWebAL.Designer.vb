@@ -28,7 +28,7 @@ Partial Class frmWebAL
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PrinterSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PlansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewPackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TrainingVideosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -61,7 +61,7 @@ Partial Class frmWebAL
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PageSetupToolStripMenuItem, Me.PrinterSetupToolStripMenuItem, Me.PlansToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PageSetupToolStripMenuItem, Me.PrinterSetupToolStripMenuItem, Me.NewPackToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -78,11 +78,11 @@ Partial Class frmWebAL
         Me.PrinterSetupToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
         Me.PrinterSetupToolStripMenuItem.Text = "Printer Setup"
         '
-        'PlansToolStripMenuItem
+        'NewPackToolStripMenuItem
         '
-        Me.PlansToolStripMenuItem.Name = "PlansToolStripMenuItem"
-        Me.PlansToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
-        Me.PlansToolStripMenuItem.Text = "New Pack"
+        Me.NewPackToolStripMenuItem.Name = "NewPackToolStripMenuItem"
+        Me.NewPackToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
+        Me.NewPackToolStripMenuItem.Text = "New Pack"
         '
         'ExitToolStripMenuItem
         '
@@ -168,6 +168,6 @@ Partial Class frmWebAL
     Friend WithEvents TrainingVideosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OnlineHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutUsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PlansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewPackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

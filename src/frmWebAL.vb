@@ -93,7 +93,7 @@ Public Class frmWebAL
         End Try
     End Sub
 
-    Private Sub PlansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlansToolStripMenuItem.Click
+    Private Sub NewPackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewPackToolStripMenuItem.Click
         frmRegister.Show()
     End Sub
 End Class

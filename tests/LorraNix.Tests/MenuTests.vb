@@ -7,7 +7,7 @@ Public Class MenuTests
         MyProject.Forms.frmWebAL.Show()
         MyProject.Forms.frmWebAL.AboutUsToolStripMenuItem.PerformClick()
         Assert.True(MyProject.Forms.frmAboutUs.Visible)
-        MyProject.Forms.frmWebAL.PlansToolStripMenuItem.PerformClick()
+        MyProject.Forms.frmWebAL.NewPackToolStripMenuItem.PerformClick()
         Assert.True(MyProject.Forms.frmRegister.Visible)
     End Sub
 End Class
