@@ -3,7 +3,7 @@ Public Class frmWebAL
     ''' Chooses the start path from how many companies the viewer lists: none goes to registration,
     ''' several let the user pick there, exactly one opens that company here.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWebAL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The viewer is shown before its list count is read, and stays open unless exactly one
         ' company is found.
         frmCompanyViewer.Show()
